@@ -4,6 +4,6 @@ Public Class Form3
     ''' </summary>
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles Button1.Click, Me.Load
         ' Zero workers gives Infinity or NaN text, not an exception; 12 / 4 gives 3.
-        N.Text = Val(H.Text) / Val(D.Text)
+        N.Text = Val(H.Text.Replace(",", ".")) / Val(D.Text)
     End Sub
 End Class

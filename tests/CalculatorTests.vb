@@ -14,16 +14,20 @@ Public Class CalculatorTests
     <Fact>
     Public Sub TUUDividesDurationByQuantity()
         Assert.Equal("3", Calculate(New TUU(), "NB", "EF", "12", "DH", "4"))
+        ' A comma is the decimal separator on this French interface.
+        Assert.Equal("3", Calculate(New TUU(), "NB", "EF", "1,5", "DH", "0,5"))
     End Sub
 
     <Fact>
     Public Sub Form2MultipliesTeamTimeByWorkers()
         Assert.Equal("6", Calculate(New Form2(), "N", "H", "2", "D", "3"))
+        Assert.Equal("3", Calculate(New Form2(), "N", "H", "1,5", "D", "2"))
     End Sub
 
     <Fact>
     Public Sub Form3DividesWorkerTimeByWorkers()
         Assert.Equal("3", Calculate(New Form3(), "N", "H", "12", "D", "4"))
+        Assert.Equal(CStr(1.5), Calculate(New Form3(), "N", "H", "4,5", "D", "3"))
     End Sub
 
     <Fact>

@@ -3,7 +3,7 @@ Public Class Form3
     ''' Runs as the form loads and on the button click.
     ''' </summary>
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles Button1.Click, Me.Load
-        ' Zero workers gives Infinity or NaN text, not an exception; 12 / 4 gives 3.
+        ' Zero workers gives Infinity or NaN text, not an exception.
         N.Text = Val(H.Text.Replace(",", ".")) / Val(D.Text)
     End Sub
 End Class
